@@ -1,3 +1,4 @@
+<Collection("TBFPDB")>
 Public Class MainFormTests
 
     <Fact>
@@ -19,6 +20,21 @@ Public Class MainFormTests
         Finally
             form.Close()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub AttachmentButtonShowsTheRowsOfTheThreeLookups()
+        Using form As New MainForm()
+            form.Show()
+            form.txtCaseType.Text = "01"
+            form.txtCCCCodes.Text = "8471300000"
+            form.txtProdKinds.Text = "A1"
+
+            form.btnAttachments.PerformClick()
+
+            Assert.Equal({"01/01 申請書 01", "01/02 切結書 01", "02/01 型式試驗報告 01", "02/02 產品照片 01"}, FileSettingTests.Rows(CType(form.dgvAttachments.DataSource, DataTable)))
+            Assert.Equal(4, form.dgvAttachments.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+        End Using
     End Sub
 
 End Class
