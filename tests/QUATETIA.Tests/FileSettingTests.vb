@@ -1,7 +1,3 @@
-Imports QUATETIA.ModuleDATA
-
-' The lookups read TBFPDB.mdb through |DataDirectory|, which one test here points elsewhere.
-<Collection("TBFPDB")>
 Public Class FileSettingTests
 
     ''' <summary>Each row as "Doc_Type/Doc_Kind Doc_Kind_Name Case_Type".</summary>
