@@ -25,14 +25,19 @@ Public Class MainForm
 
     ''' <summary>
     ''' Shows the required attachments of the case type: the Setup_Type '0' rows, then those
-    ''' matched by the CCC codes and by the product kinds.
+    ''' matched by the CCC codes and by the product kinds. A failed lookup is told on the status line.
     ''' </summary>
     Private Sub btnAttachments_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAttachments.Click
         Dim caseType As String = Me.txtCaseType.Text
-        Dim attachments As DataTable = ModuleDATA.FileSetting.GetDataBySetup_Tpye3(caseType)
-        attachments.Merge(ModuleDATA.FileSetting.GetDataBySetup_Tpye1(caseType, Me.txtCCCCodes.Text))
-        attachments.Merge(ModuleDATA.FileSetting.GetDataBySetup_Tpye2(caseType, Me.txtProdKinds.Text))
-        Me.dgvAttachments.DataSource = attachments
+        Me.dgvAttachments.DataSource = Nothing
+        Try
+            Dim attachments As DataTable = ModuleDATA.FileSetting.GetDataBySetup_Tpye3(caseType)
+            attachments.Merge(ModuleDATA.FileSetting.GetDataBySetup_Tpye1(caseType, Me.txtCCCCodes.Text))
+            attachments.Merge(ModuleDATA.FileSetting.GetDataBySetup_Tpye2(caseType, Me.txtProdKinds.Text))
+            Me.dgvAttachments.DataSource = attachments
+        Catch ex As Exception
+            Me.lblStatus.Text = "The attachment lookup failed: " & ex.Message
+        End Try
     End Sub
 
 End Class

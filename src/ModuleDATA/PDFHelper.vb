@@ -252,17 +252,18 @@ Namespace ModuleDATA
             strSQL.AppendLine(" Where a.Doc_Type = b.Doc_Type And a.Doc_Kind = b.Doc_Kind  ")
             strSQL.AppendLine(" and Case_Type = @CaseType ")
             strSQL.AppendLine(" and a.Setup_Type = '2' and ( File_Type = '0' or File_Type = '1' ) ")
-            ' The IN list has one placeholder per parsed code. With no codes it is empty, and
-            ' whatever the provider does with "in ( )" ends up in the Catch below.
+            ' The IN list has one placeholder per parsed code. With no codes nothing can match, and
+            ' the empty table is returned below without running "in ( )".
             strSQL.AppendLine(" and a.Setup_Value in ( " & String.Join(", ", codeNames) & " ) ")
             strSQL.AppendLine(" Order by a.Doc_Type, a.Doc_Kind ")
 
             Dim dt As New DataTable
+            If codeValues.Count = 0 Then Return dt
 
             Using thisOleDbConnection As New System.Data.OleDb.OleDbConnection(My.MySettings.Default.TBFPDBConnectionString),
                 thisSqlCommand As New System.Data.OleDb.OleDbCommand(strSQL.ToString(), thisOleDbConnection)
-                ' Any exception is caught and dropped. The caller gets whatever rows were filled,
-                ' possibly none, and cannot tell a failure from a lookup with no matches.
+                ' Any exception is passed on to the caller, so a failure is not taken for a lookup
+                ' with no matches.
                 Try
                     ' OLE DB binds parameters by position. @CaseType must be added first and the
                     ' codes after it, in list order, to match the placeholders in the text.
@@ -283,7 +284,7 @@ Namespace ModuleDATA
                     If thisOleDbConnection.State <> ConnectionState.Open Then thisOleDbConnection.Open()
                     thisOleDbDataAdapter.Fill(dt)
                 Catch ex As Exception
-
+                    Throw
                 End Try
             End Using
 
@@ -312,6 +313,7 @@ Namespace ModuleDATA
             strSQL.AppendLine("Order by a.Doc_Type, a.Doc_Kind ")
 
             Dim dt As New DataTable
+            If kindValues.Count = 0 Then Return dt
 
             Using thisOleDbConnection As New System.Data.OleDb.OleDbConnection(My.MySettings.Default.TBFPDBConnectionString),
                 thisSqlCommand As New System.Data.OleDb.OleDbCommand(strSQL.ToString(), thisOleDbConnection)
@@ -333,7 +335,7 @@ Namespace ModuleDATA
                     If thisOleDbConnection.State <> ConnectionState.Open Then thisOleDbConnection.Open()
                     thisOleDbDataAdapter.Fill(dt)
                 Catch ex As Exception
-
+                    Throw
                 End Try
             End Using
 
@@ -354,8 +356,8 @@ Namespace ModuleDATA
 
             Using thisOleDbConnection As New System.Data.OleDb.OleDbConnection(My.MySettings.Default.TBFPDBConnectionString),
                 thisSqlCommand As New System.Data.OleDb.OleDbCommand(strSQL.ToString(), thisOleDbConnection)
-                ' Errors are dropped here as in the other lookups, so an empty table can also mean
-                ' the query failed.
+                ' Errors are passed on as in the other lookups, so an empty table means that no
+                ' documents are configured.
                 Try
                     Dim paramCaseType As New System.Data.OleDb.OleDbParameter("@CaseType", System.Data.OleDb.OleDbType.VarChar)
                     paramCaseType.Value = CaseType
@@ -366,7 +368,7 @@ Namespace ModuleDATA
                     If thisOleDbConnection.State <> ConnectionState.Open Then thisOleDbConnection.Open()
                     thisOleDbDataAdapter.Fill(dt)
                 Catch ex As Exception
-
+                    Throw
                 End Try
             End Using
 

@@ -32,11 +32,11 @@ Public Class FileSettingTests
     End Sub
 
     <Fact>
-    Public Sub MissingDataFileGivesAnEmptyTable()
+    Public Sub MissingDataFileRaisesTheError()
         Dim empty = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName()))
         AppDomain.CurrentDomain.SetData("DataDirectory", empty.FullName)
         Try
-            Assert.Equal(0, FileSetting.GetDataBySetup_Tpye3("01").Rows.Count)
+            Assert.ThrowsAny(Of Common.DbException)(Function() FileSetting.GetDataBySetup_Tpye3("01"))
             Assert.Empty(empty.GetFiles())
         Finally
             AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
