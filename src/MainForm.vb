@@ -31,9 +31,9 @@ Public Class MainForm
         Dim caseType As String = Me.txtCaseType.Text
         Me.dgvAttachments.DataSource = Nothing
         Try
-            Dim attachments As DataTable = ModuleDATA.FileSetting.GetDataBySetup_Tpye3(caseType)
-            attachments.Merge(ModuleDATA.FileSetting.GetDataBySetup_Tpye1(caseType, Me.txtCCCCodes.Text))
-            attachments.Merge(ModuleDATA.FileSetting.GetDataBySetup_Tpye2(caseType, Me.txtProdKinds.Text))
+            Dim attachments As DataTable = ModuleDATA.FileSetting.GetDataBySetup_Type3(caseType)
+            attachments.Merge(ModuleDATA.FileSetting.GetDataBySetup_Type1(caseType, Me.txtCCCCodes.Text))
+            attachments.Merge(ModuleDATA.FileSetting.GetDataBySetup_Type2(caseType, Me.txtProdKinds.Text))
             Me.dgvAttachments.DataSource = attachments
         Catch ex As Exception
             Me.lblStatus.Text = "The attachment lookup failed: " & ex.Message

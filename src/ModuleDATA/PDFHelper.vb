@@ -237,7 +237,7 @@ Namespace ModuleDATA
         ''' settings match the given codes. Only File_Type '0' or '1' rows are returned, ordered by
         ''' Doc_Type then Doc_Kind.
         ''' </summary>
-        Public Shared Function GetDataBySetup_Tpye1(ByVal CaseType As String, ByVal CCC_Codes As String) As DataTable
+        Public Shared Function GetDataBySetup_Type1(ByVal CaseType As String, ByVal CCC_Codes As String) As DataTable
             ' The codes are passed as parameters and never spliced into the SQL text. Only the
             ' generated names @Code0, @Code1, … go into the IN list.
             Dim codeValues As List(Of String) = SplitInValues(CCC_Codes)
@@ -293,10 +293,10 @@ Namespace ModuleDATA
         End Function
 
         ''' <summary>
-        ''' Same lookup as GetDataBySetup_Tpye1 but for Setup_Type '1', matched against product
+        ''' Same lookup as GetDataBySetup_Type1 but for Setup_Type '1', matched against product
         ''' kinds.
         ''' </summary>
-        Public Shared Function GetDataBySetup_Tpye2(ByVal CaseType As String, ByVal PROD_Kinds As String) As DataTable
+        Public Shared Function GetDataBySetup_Type2(ByVal CaseType As String, ByVal PROD_Kinds As String) As DataTable
             Dim kindValues As List(Of String) = SplitInValues(PROD_Kinds)
             Dim kindNames As New List(Of String)
             For i As Integer = 0 To kindValues.Count - 1
@@ -343,7 +343,7 @@ Namespace ModuleDATA
         End Function
 
         '種類=0
-        Public Shared Function GetDataBySetup_Tpye3(ByVal CaseType As String) As DataTable
+        Public Shared Function GetDataBySetup_Type3(ByVal CaseType As String) As DataTable
             Dim strSQL As New StringBuilder
             strSQL.AppendLine(" Select  b.Doc_Type_Name, b.Doc_Kind_Name  ,a.Doc_Type, a.Doc_Kind, a.Case_Type  ")
             strSQL.AppendLine(" From File_Setting a, Doc_type b  ")
