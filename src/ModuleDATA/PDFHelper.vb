@@ -261,7 +261,7 @@ Namespace ModuleDATA
             If codeValues.Count = 0 Then Return dt
 
             Using thisOleDbConnection As New System.Data.OleDb.OleDbConnection(My.MySettings.Default.TBFPDBConnectionString),
-                thisSqlCommand As New System.Data.OleDb.OleDbCommand(strSQL.ToString(), thisOleDbConnection)
+                thisOleDbCommand As New System.Data.OleDb.OleDbCommand(strSQL.ToString(), thisOleDbConnection)
                 ' Any exception is passed on to the caller, so a failure is not taken for a lookup
                 ' with no matches.
                 Try
@@ -269,15 +269,15 @@ Namespace ModuleDATA
                     ' codes after it, in list order, to match the placeholders in the text.
                     Dim paramCaseType As New System.Data.OleDb.OleDbParameter("@CaseType", System.Data.OleDb.OleDbType.VarChar)
                     paramCaseType.Value = CaseType
-                    thisSqlCommand.Parameters.Add(paramCaseType)
+                    thisOleDbCommand.Parameters.Add(paramCaseType)
 
                     For i As Integer = 0 To codeValues.Count - 1
                         Dim paramCode As New System.Data.OleDb.OleDbParameter(codeNames(i), System.Data.OleDb.OleDbType.VarChar)
                         paramCode.Value = codeValues(i)
-                        thisSqlCommand.Parameters.Add(paramCode)
+                        thisOleDbCommand.Parameters.Add(paramCode)
                     Next
 
-                    Dim thisOleDbDataAdapter As New System.Data.OleDb.OleDbDataAdapter(thisSqlCommand)
+                    Dim thisOleDbDataAdapter As New System.Data.OleDb.OleDbDataAdapter(thisOleDbCommand)
 
                     ' The connection is opened here before Fill. Fill then leaves it open, and the
                     ' Using block closes it.
@@ -316,21 +316,21 @@ Namespace ModuleDATA
             If kindValues.Count = 0 Then Return dt
 
             Using thisOleDbConnection As New System.Data.OleDb.OleDbConnection(My.MySettings.Default.TBFPDBConnectionString),
-                thisSqlCommand As New System.Data.OleDb.OleDbCommand(strSQL.ToString(), thisOleDbConnection)
+                thisOleDbCommand As New System.Data.OleDb.OleDbCommand(strSQL.ToString(), thisOleDbConnection)
                 Try
                     ' Parameter order follows the text: @CaseType first, then @Kind0, @Kind1, … in
                     ' list order.
                     Dim paramCaseType As New System.Data.OleDb.OleDbParameter("@CaseType", System.Data.OleDb.OleDbType.VarChar)
                     paramCaseType.Value = CaseType
-                    thisSqlCommand.Parameters.Add(paramCaseType)
+                    thisOleDbCommand.Parameters.Add(paramCaseType)
 
                     For i As Integer = 0 To kindValues.Count - 1
                         Dim paramKind As New System.Data.OleDb.OleDbParameter(kindNames(i), System.Data.OleDb.OleDbType.VarChar)
                         paramKind.Value = kindValues(i)
-                        thisSqlCommand.Parameters.Add(paramKind)
+                        thisOleDbCommand.Parameters.Add(paramKind)
                     Next
 
-                    Dim thisOleDbDataAdapter As New System.Data.OleDb.OleDbDataAdapter(thisSqlCommand)
+                    Dim thisOleDbDataAdapter As New System.Data.OleDb.OleDbDataAdapter(thisOleDbCommand)
 
                     If thisOleDbConnection.State <> ConnectionState.Open Then thisOleDbConnection.Open()
                     thisOleDbDataAdapter.Fill(dt)
@@ -355,15 +355,15 @@ Namespace ModuleDATA
             Dim dt As New DataTable
 
             Using thisOleDbConnection As New System.Data.OleDb.OleDbConnection(My.MySettings.Default.TBFPDBConnectionString),
-                thisSqlCommand As New System.Data.OleDb.OleDbCommand(strSQL.ToString(), thisOleDbConnection)
+                thisOleDbCommand As New System.Data.OleDb.OleDbCommand(strSQL.ToString(), thisOleDbConnection)
                 ' Errors are passed on as in the other lookups, so an empty table means that no
                 ' documents are configured.
                 Try
                     Dim paramCaseType As New System.Data.OleDb.OleDbParameter("@CaseType", System.Data.OleDb.OleDbType.VarChar)
                     paramCaseType.Value = CaseType
-                    thisSqlCommand.Parameters.Add(paramCaseType)
+                    thisOleDbCommand.Parameters.Add(paramCaseType)
 
-                    Dim thisOleDbDataAdapter As New System.Data.OleDb.OleDbDataAdapter(thisSqlCommand)
+                    Dim thisOleDbDataAdapter As New System.Data.OleDb.OleDbDataAdapter(thisOleDbCommand)
 
                     If thisOleDbConnection.State <> ConnectionState.Open Then thisOleDbConnection.Open()
                     thisOleDbDataAdapter.Fill(dt)
